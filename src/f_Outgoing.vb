@@ -1,0 +1,143 @@
+Public Class f_Outgoing
+
+    ''' <summary>
+    ''' Starts True so that the value and row events raised while Fill loads the grid do not enable
+    ''' saving; only a cell click clears it.
+    ''' </summary>
+    Private m_isLoading As Boolean = True 'tracks when form reads data.  Don't trigger change event when isLoading is set to True
+
+    Private Sub f_Outgoing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' ClearBeforeFill is True, so Fill empties the table before loading the rows.
+        Me.MyOutgoingItemsTableAdapter.Fill(Me.SimplyHomeDBDataSet.myOutgoingItems)
+
+    End Sub
+
+    Private Sub refreshCurrentView()
+        ' Reloading clears the table first, so any unsaved grid edits are dropped.
+        Me.MyOutgoingItemsTableAdapter.Fill(Me.SimplyHomeDBDataSet.myOutgoingItems)
+    End Sub
+
+
+
+#Region "User Changes And Save"
+
+    Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
+
+        If Not m_isLoading Then
+            Me.SaveChanges_Button.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
+
+        If (DataGridView1.Columns(e.ColumnIndex).Name = "myDate") Then
+            Try
+                ' The implicit conversion throws on text that is not a date in the current
+                ' culture; Cancel keeps the focus in the cell until it is corrected.
+                Dim d As Date = e.FormattedValue
+            Catch ex As Exception
+                MessageBox.Show("Ongeldig formaat, enkel datums zijn toegestaan, bv 31/12/2001")
+                e.Cancel = True
+            End Try
+        End If
+
+        If (DataGridView1.Columns(e.ColumnIndex).Name = "myAmount") Then
+            Try
+                Dim d As Double = e.FormattedValue
+                ' Both bounds are exclusive: 999999999.99 passes, while 1000000000 and -1000000000
+                ' are rejected.
+                If (d <= -1000000000 OrElse d >= 1000000000) Then
+                    MessageBox.Show("Ongeldig formaat, enkel getallen tussen -999.999.999,99 en 999.999.999 zijn toegestaan")
+                    e.Cancel = True
+                End If
+            Catch ex As Exception
+                MessageBox.Show("Ongeldig formaat, enkel getallen tussen -999.999.999,99 en 999.999.999 zijn toegestaan")
+                e.Cancel = True
+            End Try
+        End If
+
+        If (DataGridView1.Columns(e.ColumnIndex).Name = "myOwner") Then
+            Try
+                Dim d As String = e.FormattedValue
+            Catch ex As Exception
+                MessageBox.Show("Ongeldig formaat, enkel tekst is toegestaan")
+                e.Cancel = True
+            End Try
+        End If
+
+        If (DataGridView1.Columns(e.ColumnIndex).Name = "myRemark") Then
+            Try
+                Dim d As String = e.FormattedValue
+            Catch ex As Exception
+                MessageBox.Show("Ongeldig formaat, enkel tekst is toegestaan")
+                e.Cancel = True
+            End Try
+        End If
+
+    End Sub
+
+    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        ' From the first click on, value changes and removed rows count as user edits.
+        m_isLoading = False
+    End Sub
+
+    Private Sub DataGridView1_RowsRemoved(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
+        If Not m_isLoading Then
+            Me.SaveChanges_Button.Enabled = True
+        End If
+    End Sub
+
+    Private Sub SaveChanges_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChanges_Button.Click
+
+        Try
+            MyOutgoingItemsTableAdapter.Update(SimplyHomeDBDataSet.myOutgoingItems)
+            SaveChanges_Button.Enabled = False
+        Catch ex As Exception
+            MessageBox.Show("Fout tijdens toepassen van de wijzigingen")
+            ' The button stays enabled so the save can be retried.
+            SaveChanges_Button.Enabled = True
+        End Try
+
+    End Sub
+
+#End Region
+
+    Private Sub New_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles New_Button.Click
+
+        Dim f As New OutObject
+        If (f.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            refreshCurrentView()
+        End If
+    End Sub
+
+    Private Sub Change_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Change_Button.Click
+
+        ' With no cell selected there is no row to edit.
+        If DataGridView1.SelectedCells.Count <= 0 Then
+            Exit Sub
+        End If
+
+        Dim row As DataGridViewRow = DataGridView1.Rows(DataGridView1.SelectedCells(0).RowIndex)
+
+        ' Create the new cOutObject and pass to new form OutObject
+
+        Dim mOut As New cOutObject(DataGridView1.Item("MyId", DataGridView1.SelectedCells(0).RowIndex).Value)
+        ' Column lookup by name ignores case, so "MyDate" finds the myDate column.
+        mOut.OutDate = DataGridView1.Item("MyDate", DataGridView1.SelectedCells(0).RowIndex).Value
+        mOut.OutAmount = DataGridView1.Item("MyAmount", DataGridView1.SelectedCells(0).RowIndex).Value
+        mOut.OutOwner = DataGridView1.Item("MyOwner", DataGridView1.SelectedCells(0).RowIndex).Value
+        mOut.OutRemark = DataGridView1.Item("MyRemark", DataGridView1.SelectedCells(0).RowIndex).Value
+
+        Dim mEdit As New OutObject
+        mEdit.myCurrentObject = mOut
+
+        ' The grid is reloaded only when the dialog returns OK.
+        If (mEdit.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            refreshCurrentView()
+        End If
+
+    End Sub
+
+End Class
