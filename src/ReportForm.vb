@@ -140,6 +140,21 @@ Partial Public Class ReportForm
 
 #End Region
 
+    ''' <summary>
+    ''' The first and last day of the chosen month of the chosen year, or of the whole year when
+    ''' Jaarlijks is checked.
+    ''' </summary>
+    Private Sub setStartEnd()
+        Dim year As Integer = CInt(Year_combo.SelectedItem)
+        If rb_yearly.Checked Then
+            startDd = New Date(year, 1, 1)
+            endDd = New Date(year, 12, 31)
+        Else
+            startDd = New Date(year, monthToInt(CStr(Month_combo.SelectedItem)), 1)
+            endDd = startDd.AddMonths(1).AddDays(-1)
+        End If
+    End Sub
+
     Private Sub setParameters()
 
         ' These names must match the parameters declared in both report files, or SetParameters

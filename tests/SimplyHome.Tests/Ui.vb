@@ -1,0 +1,89 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's forms as a user does, and the database behind them.
+''' </summary>
+Module Ui
+
+    ''' <summary>
+    ''' The text of each message box that Run closed.
+    ''' </summary>
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>
+    ''' Mono's settings provider reads no config file inside the runner's test domain, so the
+    ''' setting takes the connection string of the domain's config, src/app.config.
+    ''' </summary>
+    Sub New()
+        Global.SimplyHome.My.MySettings.Default("SimplyHomeDBConnectionString1") =
+            Configuration.ConfigurationManager.ConnectionStrings("SimplyHome.My.MySettings.SimplyHomeDBConnectionString1").ConnectionString
+    End Sub
+
+    ''' <summary>
+    ''' Runs action while a timer answers, in turn, each dialog that it opens with the next of
+    ''' answers, and closes each message box.
+    ''' </summary>
+    Public Sub Run(ByVal action As Action, ByVal ParamArray answers As Action(Of Form)())
+        Dim pending As New Queue(Of Action(Of Form))(answers)
+        Dim handled As New HashSet(Of Form)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not dialog.Modal OrElse Not dialog.Visible OrElse handled.Contains(dialog) Then Continue For
+                    handled.Add(dialog)
+                    Dim text = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    If text IsNot Nothing Then
+                        Messages.Add(CStr(text.GetValue(dialog)))
+                        dialog.Close()
+                    ElseIf pending.Count > 0 Then
+                        pending.Dequeue()(dialog)
+                    Else
+                        dialog.Close()
+                    End If
+                Next
+            End Sub
+        Messages.Clear()
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Assert.Empty(pending)
+    End Sub
+
+    ''' <summary>
+    ''' The main window, shown, as My.Application creates it.
+    ''' </summary>
+    Public Function ShowStart() As Start
+        Dim window As New Start()
+        window.Show()
+        Return window
+    End Function
+
+    Public Function Screen(Of T As Form)(ByVal window As Start) As T
+        Return window.SplitContainer1.Panel2.Controls.OfType(Of T)().Single()
+    End Function
+
+    Public Function Sql(ByVal statement As String) As Object
+        Using connection As New SqlClient.SqlConnection(Global.SimplyHome.My.MySettings.Default.SimplyHomeDBConnectionString1)
+            connection.Open()
+            Using command As New SqlClient.SqlCommand(statement, connection)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Empties both tables, then stores the given rows.
+    ''' </summary>
+    Public Sub Reset(ByVal ParamArray inserts As String())
+        Sql("DELETE FROM myIncomingItems; DELETE FROM myOutgoingItems")
+        For Each insert As String In inserts
+            Sql(insert)
+        Next
+    End Sub
+
+End Module
