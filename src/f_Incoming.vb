@@ -75,6 +75,19 @@ Public Class f_Incoming
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono parses the typed text before CellValidating, so text that is no date or no number
+    ''' ends here: it gets the same message and the cell is kept.
+    ''' </summary>
+    Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
+        If Me.DataGridView1.Columns(e.ColumnIndex).Name = "myDate" Then
+            MessageBox.Show("Ongeldig formaat, enkel datums toegestaan, bv 31/12/2001")
+        Else
+            MessageBox.Show("Ongeldig formaat, enkel getallen tussen -999.999.999,99 en 999.999.999 zijn toegestaan")
+        End If
+        e.Cancel = True
+    End Sub
+
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         m_isLoading = False
     End Sub
@@ -87,7 +100,9 @@ Public Class f_Incoming
 
     Private Sub SaveChanges_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChanges_Button.Click
         Try
-            ' Writes the added, changed and deleted rows of the table back to the database.
+            ' Writes the added, changed and deleted rows of the table back to the database, the row
+            ' still being edited in the grid included.
+            Me.MyIncomingItemsBindingSource.EndEdit()
             Me.MyIncomingItemsTableAdapter.Update(Me.SimplyHomeDBDataSet.myIncomingItems)
             Me.SaveChanges_Button.Enabled = False
         Catch ex As Exception
@@ -109,10 +124,10 @@ Public Class f_Incoming
             ' Only the row of the first selected cell is edited, even when several rows are
             ' selected.
             currentrow = Me.DataGridView1.Rows(Me.DataGridView1.SelectedCells(0).RowIndex)
-            Dim currentObject As New cMoneyObject(CType(Me.DataGridView1.Item("MyId", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Long))
-            currentObject.MoneyDate = CType(Me.DataGridView1.Item("MyDate", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Date)
-            currentObject.MoneyAmount = CType(Me.DataGridView1.Item("MyAmount", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Double)
-            currentObject.MoneyRemark = CType(Me.DataGridView1.Item("MyRemark", Me.DataGridView1.SelectedCells(0).RowIndex).Value, String)
+            Dim currentObject As New cMoneyObject(CType(Me.DataGridView1.Item("myId", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Long))
+            currentObject.MoneyDate = CType(Me.DataGridView1.Item("myDate", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Date)
+            currentObject.MoneyAmount = CType(Me.DataGridView1.Item("myAmount", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Double)
+            currentObject.MoneyRemark = CType(Me.DataGridView1.Item("myRemark", Me.DataGridView1.SelectedCells(0).RowIndex).Value, String)
             Dim moneyDialog As New MoneyObject()
             moneyDialog.myCurrentObject = currentObject
             If moneyDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -78,6 +78,19 @@ Public Class f_Outgoing
 
     End Sub
 
+    ''' <summary>
+    ''' Mono parses the typed text before CellValidating, so text that is no date or no number
+    ''' ends here: it gets the same message and the cell is kept.
+    ''' </summary>
+    Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
+        If (DataGridView1.Columns(e.ColumnIndex).Name = "myDate") Then
+            MessageBox.Show("Ongeldig formaat, enkel datums zijn toegestaan, bv 31/12/2001")
+        Else
+            MessageBox.Show("Ongeldig formaat, enkel getallen tussen -999.999.999,99 en 999.999.999 zijn toegestaan")
+        End If
+        e.Cancel = True
+    End Sub
+
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         ' From the first click on, value changes and removed rows count as user edits.
         m_isLoading = False
@@ -92,6 +105,7 @@ Public Class f_Outgoing
     Private Sub SaveChanges_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveChanges_Button.Click
 
         Try
+            MyOutgoingItemsBindingSource.EndEdit()
             MyOutgoingItemsTableAdapter.Update(SimplyHomeDBDataSet.myOutgoingItems)
             SaveChanges_Button.Enabled = False
         Catch ex As Exception
@@ -123,12 +137,11 @@ Public Class f_Outgoing
 
         ' Create the new cOutObject and pass to new form OutObject
 
-        Dim mOut As New cOutObject(DataGridView1.Item("MyId", DataGridView1.SelectedCells(0).RowIndex).Value)
-        ' Column lookup by name ignores case, so "MyDate" finds the myDate column.
-        mOut.OutDate = DataGridView1.Item("MyDate", DataGridView1.SelectedCells(0).RowIndex).Value
-        mOut.OutAmount = DataGridView1.Item("MyAmount", DataGridView1.SelectedCells(0).RowIndex).Value
-        mOut.OutOwner = DataGridView1.Item("MyOwner", DataGridView1.SelectedCells(0).RowIndex).Value
-        mOut.OutRemark = DataGridView1.Item("MyRemark", DataGridView1.SelectedCells(0).RowIndex).Value
+        Dim mOut As New cOutObject(DataGridView1.Item("myId", DataGridView1.SelectedCells(0).RowIndex).Value)
+        mOut.OutDate = DataGridView1.Item("myDate", DataGridView1.SelectedCells(0).RowIndex).Value
+        mOut.OutAmount = DataGridView1.Item("myAmount", DataGridView1.SelectedCells(0).RowIndex).Value
+        mOut.OutOwner = DataGridView1.Item("myOwner", DataGridView1.SelectedCells(0).RowIndex).Value
+        mOut.OutRemark = DataGridView1.Item("myRemark", DataGridView1.SelectedCells(0).RowIndex).Value
 
         Dim mEdit As New OutObject
         mEdit.myCurrentObject = mOut

@@ -11,12 +11,12 @@ Public Class StartTests
         Assert.Empty(window.SplitContainer1.Panel2.Controls)
 
         window.Incoming_btn.PerformClick()
-        Dim incoming As f_Incoming = Screen(Of f_Incoming)(window)
+        Dim incoming As f_Incoming = PanelScreen(Of f_Incoming)(window)
         Assert.Equal(2, incoming.SimplyHomeDBDataSet.myIncomingItems.Count)
         Assert.Equal(150D, incoming.SimplyHomeDBDataSet.myIncomingItems(0).myAmount)
 
         window.Outgoing_btn.PerformClick()
-        Dim outgoing As f_Outgoing = Screen(Of f_Outgoing)(window)
+        Dim outgoing As f_Outgoing = PanelScreen(Of f_Outgoing)(window)
         Assert.Equal(1, window.SplitContainer1.Panel2.Controls.Count)
         Assert.Equal("Bakker", outgoing.DataGridView1.Item("myOwner", 0).Value)
         window.Close()

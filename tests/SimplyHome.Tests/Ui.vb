@@ -55,17 +55,49 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' The main window, shown, as My.Application creates it.
+    ''' The main window, shown as My.Application shows it, once the last test's windows are closed.
     ''' </summary>
     Public Function ShowStart() As Start
+        For Each left As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            left.Close()
+        Next
         Dim window As New Start()
         window.Show()
         Return window
     End Function
 
-    Public Function Screen(Of T As Form)(ByVal window As Start) As T
+    Public Function PanelScreen(Of T As Form)(ByVal window As Start) As T
         Return window.SplitContainer1.Panel2.Controls.OfType(Of T)().Single()
     End Function
+
+    ''' <summary>
+    ''' A click on the grid's cell.
+    ''' </summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer)
+        grid.CurrentCell = grid.Item(column, row)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
+    End Sub
+
+    ''' <summary>
+    ''' Types text into the cell and leaves it; False when the grid kept the cell for a correction.
+    ''' </summary>
+    Public Function TypeInCell(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer, ByVal text As String) As Boolean
+        ClickCell(grid, column, row)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        Return grid.EndEdit()
+    End Function
+
+    ''' <summary>
+    ''' The row selected by its header, then the Delete key.
+    ''' </summary>
+    Public Sub DeleteRow(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.ClearSelection()
+        grid.Rows(row).Selected = True
+        GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(grid, {Keys.Delete})
+    End Sub
 
     Public Function Sql(ByVal statement As String) As Object
         Using connection As New SqlClient.SqlConnection(Global.SimplyHome.My.MySettings.Default.SimplyHomeDBConnectionString1)
