@@ -26,6 +26,7 @@ Module Ui
     Public Sub Run(ByVal action As Action, ByVal ParamArray answers As Action(Of Form)())
         Dim pending As New Queue(Of Action(Of Form))(answers)
         Dim handled As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
@@ -37,7 +38,18 @@ Module Ui
                         Messages.Add(CStr(text.GetValue(dialog)))
                         dialog.Close()
                     ElseIf pending.Count > 0 Then
-                        pending.Dequeue()(dialog)
+                        ' Answered after this tick, so that its own message boxes get ticks too; a
+                        ' failed answer closes its dialog and fails the test.
+                        Dim answer As Action(Of Form) = pending.Dequeue()
+                        dialog.BeginInvoke(New Action(
+                            Sub()
+                                Try
+                                    answer(dialog)
+                                Catch ex As Exception
+                                    failure = ex
+                                    dialog.Close()
+                                End Try
+                            End Sub))
                     Else
                         dialog.Close()
                     End If
@@ -51,6 +63,7 @@ Module Ui
             timer.Stop()
             timer.Dispose()
         End Try
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Assert.Empty(pending)
     End Sub
 
