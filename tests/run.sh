@@ -12,9 +12,8 @@ standin=$!
 trap 'kill $standin; rm -rf "$SIMPLYHOME_DATA"' EXIT
 for _ in $(seq 100); do (echo > /dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.2; done
 
-packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 status=0
-timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  tests/SimplyHome.Tests/bin/Debug/net48/SimplyHome.Tests.dll | tee /tmp/simplyhome-tests.log || status=$?
+timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono tests/SimplyHome.Tests/bin/Debug/net48/xunit.console.exe \
+  tests/SimplyHome.Tests/bin/Debug/net48/SimplyHome.Tests.dll -noappdomain | tee /tmp/simplyhome-tests.log || status=$?
 awk '/Total: [0-9]+, Errors/ { gsub(",", ""); print "tests: " $3 - $5 - $7 - $9 " passed, " $5 + $7 " failed" }' /tmp/simplyhome-tests.log
 exit $status

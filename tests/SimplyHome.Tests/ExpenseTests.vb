@@ -1,4 +1,5 @@
 Public Class ExpenseTests
+    Inherits UiTest
 
     Private Const Payees As String = "INSERT INTO myOutgoingItems (myDate, myAmount, myOwner, myRemark) VALUES ('2026-01-07 00:00:00.000', 42500, 'Bakker', 'Brood'), ('2026-01-09 00:00:00.000', 120000, 'Slager', 'Worst'), ('2026-02-07 00:00:00.000', 38000, 'Bakker', NULL), ('2026-02-08 00:00:00.000', 9900, NULL, 'Kiosk')"
 

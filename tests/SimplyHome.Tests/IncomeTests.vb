@@ -1,4 +1,5 @@
 Public Class IncomeTests
+    Inherits UiTest
 
     Private Const TwoRows As String = "INSERT INTO myIncomingItems (myDate, myAmount, myRemark) VALUES ('2026-01-05 00:00:00.000', 1500000, 'Loon'), ('2026-02-05 00:00:00.000', 25000, 'Rente')"
 

@@ -1,4 +1,5 @@
 Public Class ReportTests
+    Inherits UiTest
 
     <Fact>
     Public Sub StartHandsTheViewerTheReportItsDataAndTheFirstAndLastDayOfTheMonthOrYear()

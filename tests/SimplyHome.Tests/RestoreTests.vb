@@ -1,4 +1,5 @@
 Public Class RestoreTests
+    Inherits UiTest
 
     Private Shared Function Restore(ByVal window As Start, ByVal backupFile As String) As Boolean
         Dim restored As Boolean

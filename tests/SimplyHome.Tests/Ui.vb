@@ -11,15 +11,6 @@ Module Ui
     Public ReadOnly Messages As New List(Of String)
 
     ''' <summary>
-    ''' Mono's settings provider reads no config file inside the runner's test domain, so the
-    ''' setting takes the connection string of the domain's config, src/app.config.
-    ''' </summary>
-    Sub New()
-        Global.SimplyHome.My.MySettings.Default("SimplyHomeDBConnectionString1") =
-            Configuration.ConfigurationManager.ConnectionStrings("SimplyHome.My.MySettings.SimplyHomeDBConnectionString1").ConnectionString
-    End Sub
-
-    ''' <summary>
     ''' Runs action while a timer answers, in turn, each dialog that it opens with the next of
     ''' answers, and closes each message box.
     ''' </summary>
@@ -62,6 +53,10 @@ Module Ui
         Finally
             timer.Stop()
             timer.Dispose()
+            ' The program leaves its dialogs undisposed, and Mono's finalizer chokes on them at exit.
+            For Each dialog As Form In handled
+                dialog.Dispose()
+            Next
         End Try
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Assert.Empty(pending)
@@ -71,13 +66,21 @@ Module Ui
     ''' The main window, shown as My.Application shows it, once the last test's windows are closed.
     ''' </summary>
     Public Function ShowStart() As Start
-        For Each left As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            left.Close()
-        Next
+        CloseAll()
         Dim window As New Start()
         window.Show()
         Return window
     End Function
+
+    ''' <summary>
+    ''' Closes and disposes every open window, the screens that Start dropped from its panel too.
+    ''' </summary>
+    Public Sub CloseAll()
+        For Each left As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            left.Close()
+            left.Dispose()
+        Next
+    End Sub
 
     Public Function PanelScreen(Of T As Form)(ByVal window As Start) As T
         Return window.SplitContainer1.Panel2.Controls.OfType(Of T)().Single()
@@ -132,3 +135,14 @@ Module Ui
     End Sub
 
 End Module
+
+''' <summary>
+''' A test that leaves no window behind.
+''' </summary>
+Public MustInherit Class UiTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
