@@ -48,6 +48,8 @@ Public Class TdsSession
                 End Select
             Loop
         Catch ex As IOException
+        Catch ex As Exception
+            Console.Error.WriteLine("SQL Server stand-in: connection dropped: " & ex.Message)
         Finally
             If m_Sqlite IsNot Nothing Then m_Sqlite.Dispose()
             m_Client.Close()
@@ -288,7 +290,7 @@ Public Class TdsSession
                         End If
                     End Using
                 End Using
-            Catch ex As Exception When TypeOf ex Is SqliteException OrElse TypeOf ex Is IOException OrElse TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is FormatException
+            Catch ex As Exception
                 tokens.ErrorToken(50000, ex.Message)
                 tokens.Write(Done(&H2, 0, 0))
                 Exit For
@@ -389,7 +391,7 @@ Public Class TdsSession
             End If
             Return
         End If
-        tokens.WriteByte(8)
+        If type <> Column.NVarChar Then tokens.WriteByte(8)
         Select Case type
             Case Column.BigInt : tokens.Write(Convert.ToInt64(value))
             Case Column.Float : tokens.Write(Convert.ToDouble(value))
@@ -408,7 +410,6 @@ Public Class TdsSession
                 tokens.Write(days)
                 tokens.Write(CUInt(ticks))
             Case Column.NVarChar
-                tokens.Stream.Position -= 1
                 Dim text As Byte() = Encoding.Unicode.GetBytes(Convert.ToString(value, Globalization.CultureInfo.InvariantCulture))
                 tokens.Write(CULng(text.Length))
                 If text.Length > 0 Then
@@ -441,14 +442,8 @@ Public Class TdsSession
             MyBase.New(New MemoryStream())
         End Sub
 
-        Public ReadOnly Property Stream As MemoryStream
-            Get
-                Return CType(BaseStream, MemoryStream)
-            End Get
-        End Property
-
         Public Function ToArray() As Byte()
-            Return Stream.ToArray()
+            Return CType(BaseStream, MemoryStream).ToArray()
         End Function
 
         Public Sub WriteByte(ByVal value As Integer)
