@@ -5,7 +5,6 @@
 Public Enum ZoomMode
     FullPage
     PageWidth
-    Percent
 End Enum
 
 Public Class ReportDataSource

@@ -14,7 +14,6 @@ Public Class TdsSession
 
     Private Enum Column
         BigInt
-        Float
         DateTime
         Money
         NVarChar
@@ -204,33 +203,27 @@ Public Class TdsSession
     Private Shared Function ReadValue(ByVal reader As BinaryReader) As Object
         Dim type As Byte = reader.ReadByte()
         Select Case type
-            Case &H26, &H68, &H6D, &H6E, &H6F
+            Case &H26, &H6E, &H6F
                 reader.ReadByte()
                 Dim length As Integer = reader.ReadByte()
                 If length = 0 Then Return DBNull.Value
                 Select Case type
-                    Case &H26, &H68
+                    Case &H26
                         Dim bytes(7) As Byte
                         reader.Read(bytes, 0, length)
-                        If length < 8 AndAlso (bytes(length - 1) And &H80) <> 0 AndAlso type = &H26 Then
+                        If length < 8 AndAlso (bytes(length - 1) And &H80) <> 0 Then
                             For i As Integer = length To 7 : bytes(i) = &HFF : Next
                         End If
                         Return BitConverter.ToInt64(bytes, 0)
-                    Case &H6D
-                        Return If(length = 4, CDbl(reader.ReadSingle()), reader.ReadDouble())
                     Case &H6E
-                        If length = 4 Then Return CLng(reader.ReadInt32())
                         Dim high As Long = reader.ReadInt32()
                         Return (high << 32) Or reader.ReadUInt32()
                     Case Else
-                        If length = 4 Then
-                            Return BaseDate.AddDays(reader.ReadUInt16()).AddMinutes(reader.ReadUInt16()).ToString(DateFormat)
-                        End If
                         Dim days As Integer = reader.ReadInt32()
                         Dim ticks As UInteger = reader.ReadUInt32()
                         Return BaseDate.AddDays(days).AddMilliseconds(Math.Round(ticks * 10.0R / 3.0R)).ToString(DateFormat)
                 End Select
-            Case &HE7, &HEF, &HA7, &HAF
+            Case &HE7
                 Dim maxLength As UShort = reader.ReadUInt16()
                 reader.ReadBytes(5)
                 Dim bytes As Byte()
@@ -248,7 +241,7 @@ Public Class TdsSession
                     If length = &HFFFF Then Return DBNull.Value
                     bytes = reader.ReadBytes(length)
                 End If
-                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode.GetString(bytes), Encoding.Latin1.GetString(bytes))
+                Return Encoding.Unicode.GetString(bytes)
         End Select
         Throw New NotSupportedException("The SQL Server stand-in does not take parameters of TDS type 0x" & type.ToString("X2") & ".")
     End Function
@@ -347,8 +340,6 @@ Public Class TdsSession
                 types(i) = Column.DateTime
             ElseIf declared.Contains("int") OrElse (Not declared.Contains("char") AndAlso TypeOf sample Is Long) Then
                 types(i) = Column.BigInt
-            ElseIf declared.Contains("real") OrElse declared.Contains("float") OrElse (Not declared.Contains("char") AndAlso TypeOf sample Is Double) Then
-                types(i) = Column.Float
             Else
                 types(i) = Column.NVarChar
             End If
@@ -361,7 +352,6 @@ Public Class TdsSession
             tokens.Write(CUShort(&H1))
             Select Case types(i)
                 Case Column.BigInt : tokens.Write(New Byte() {&H26, 8})
-                Case Column.Float : tokens.Write(New Byte() {&H6D, 8})
                 Case Column.DateTime : tokens.Write(New Byte() {&H6F, 8})
                 Case Column.Money : tokens.Write(New Byte() {&H6E, 8})
                 Case Column.NVarChar
@@ -394,7 +384,6 @@ Public Class TdsSession
         If type <> Column.NVarChar Then tokens.WriteByte(8)
         Select Case type
             Case Column.BigInt : tokens.Write(Convert.ToInt64(value))
-            Case Column.Float : tokens.Write(Convert.ToDouble(value))
             Case Column.Money
                 Dim units As Long = If(TypeOf value Is Long, CLng(value), CLng(Math.Round(Convert.ToDecimal(value) * 10000D)))
                 tokens.Write(CInt(units >> 32))
