@@ -12,9 +12,13 @@ Public Class Databases
         m_SchemaScript = schemaScript
     End Sub
 
+    Private Function FileOf(ByVal database As String) As String
+        Return IO.Path.Combine(m_Folder, database & ".sqlite")
+    End Function
+
     Private Function ConnectionString(ByVal database As String) As String
         Return New SqliteConnectionStringBuilder() With {
-            .DataSource = IO.Path.Combine(m_Folder, database & ".sqlite"),
+            .DataSource = FileOf(database),
             .Pooling = False,
             .DefaultTimeout = 30}.ToString()
     End Function
@@ -29,7 +33,7 @@ Public Class Databases
             Return memory
         End If
         SyncLock m_Lock
-            Dim isNew As Boolean = Not IO.File.Exists(IO.Path.Combine(m_Folder, database & ".sqlite"))
+            Dim isNew As Boolean = Not IO.File.Exists(FileOf(database))
             Dim connection As New SqliteConnection(ConnectionString(database))
             connection.Open()
             If isNew Then
