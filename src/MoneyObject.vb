@@ -81,6 +81,8 @@ Public Class MoneyObject
         Catch exp As Exception
 
             MessageBox.Show("Fout tijdens updaten van huidig item")
+            ' Het formulier blijft open, zodat niets als opgeslagen geldt
+            Exit Sub
 
         End Try
 
@@ -99,10 +101,10 @@ Public Class MoneyObject
         ' Hebben we net een nieuwe record aangemaakt met leegstaande waarden
         ' DUs moeten we die nu verwijderen in de databank
         '
-        If m_isNewItem AndAlso Me.ThisNud.Value = 0 AndAlso Me.ThisRemark.Text = "" Then
+        If m_isNewItem Then
 
-            ' Only a new row whose amount is still 0 and remark still empty is deleted; if
-            ' anything was entered, Cancel keeps the row.
+            ' Nothing typed is stored before OK, so the new row is still empty, whatever was
+            ' entered.
             Try
 
                 Me.MyIncomingItemsTableAdapter.DeleteByIdQuery(Me.m_myCurrentObject.MoneyId)
@@ -164,11 +166,13 @@ Public Class MoneyObject
         Catch exp As Exception
 
             MessageBox.Show("Fout tijdens opslaan van nieuwe rij in databank")
+            ' Wegspringen uit het formulier
+            Me.Close()
 
         End Try
 
 
-        ' Returns 0 when the insert fails.
+        ' Returns 0 when the insert fails; the form then closes.
         Return retvalue
 
     End Function

@@ -79,6 +79,7 @@ Public Class OutObject
             MyOutgoingItemsTableAdapter.UpdateByIdQuery(ThisDtp.Value.Date, ThisNud.Value, formattedOwner, ThisRemark.Text.ToString(), m_myCurrentObject.OutId)
         Catch ex As Exception
             MessageBox.Show("Fout tijdens update van huidig item")
+            Exit Sub
         End Try
 
         'everything is ok, so close form
@@ -89,7 +90,7 @@ Public Class OutObject
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
 
         'delete entry if new item was aborted
-        If m_isNewItem = True AndAlso ThisNud.Value = 0 AndAlso ThisOwner.Text = "" AndAlso ThisRemark.Text = "" Then
+        If m_isNewItem = True Then
 
             Try
                 Me.MyOutgoingItemsTableAdapter.DeleteByIdQuery(m_myCurrentObject.OutId)
@@ -133,7 +134,7 @@ Public Class OutObject
 
     ''' <summary>
     ''' Inserts an empty payment and returns its new id. If the insert throws, 0 is returned and the
-    ''' dialog goes on with id 0.
+    ''' dialog closes.
     ''' </summary>
     Private Function createNewDBEntry() As Long
         Dim rowId As Long = 0
@@ -142,7 +143,7 @@ Public Class OutObject
             rowId = Me.MyOutgoingItemsTableAdapter.InsertQuery(Now, 0, "", "")
         Catch ex As Exception
             MessageBox.Show("Fout tijdens toevoegen van nieuwe rij in database")
-
+            Me.Close()
         End Try
         Return CLng(rowId)
 

@@ -31,7 +31,10 @@ Public Class Start
   ''' </summary>
   Private Sub Incoming_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Incoming_btn.Click
 
-    ' Only the newly created screen remains in the right panel.
+    ' Only the newly created screen remains in the right panel; the old one is disposed.
+    For Each oldScreen As Control In SplitContainer1.Panel2.Controls.Cast(Of Control)().ToList()
+      oldScreen.Dispose()
+    Next
     SplitContainer1.Panel2.Controls.Clear()
     Dim fIncomeForm As New f_Incoming()
 
@@ -50,6 +53,9 @@ Public Class Start
   ''' Bij klikken op de knop Uitgaand wordt het formulier Uitgaand getoond
   ''' </summary>
   Private Sub Outgoing_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Outgoing_btn.Click
+    For Each oldScreen As Control In SplitContainer1.Panel2.Controls.Cast(Of Control)().ToList()
+      oldScreen.Dispose()
+    Next
     SplitContainer1.Panel2.Controls.Clear()
     Dim fOutgoingForm As New f_Outgoing()
 
@@ -94,8 +100,12 @@ Public Class Start
         Cursor = Cursors.WaitCursor
         Dim mRestoreBackup As New RestoreBackup()
         myCurrentForm = mRestoreBackup
-        mRestoreBackup.ShowDialog()
-        Cursor = Cursors.Default
+        Try
+            mRestoreBackup.ShowDialog()
+        Finally
+            Cursor = Cursors.Default
+            mRestoreBackup.Dispose()
+        End Try
         mRestoreBackup = Nothing
 
     End Sub

@@ -1,8 +1,8 @@
 Public Class f_Incoming
 
     ''' <summary>
-    ''' Stays True until the first cell click, so the change and removal events raised while Fill
-    ''' loads the grid do not enable the save button.
+    ''' True while Fill loads the grid, so the change and removal events it raises do not enable the
+    ''' save button.
     ''' </summary>
     Dim m_isLoading As Boolean = True
 
@@ -16,6 +16,7 @@ Public Class f_Incoming
     Private Sub Incoming_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.MyIncomingItemsTableAdapter.Fill(Me.SimplyHomeDBDataSet.myIncomingItems)
+        m_isLoading = False
 
     End Sub
 
@@ -24,7 +25,9 @@ Public Class f_Incoming
     ''' not saved yet.
     ''' </summary>
     Private Sub refreshCurrentView()
+        m_isLoading = True
         Me.MyIncomingItemsTableAdapter.Fill(Me.SimplyHomeDBDataSet.myIncomingItems)
+        m_isLoading = False
     End Sub
 
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
@@ -113,9 +116,11 @@ Public Class f_Incoming
     End Sub
 
     Private Sub New_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles New_Button.Click
-        If New MoneyObject().ShowDialog() = Windows.Forms.DialogResult.OK Then
+        Dim moneyDialog As New MoneyObject()
+        If moneyDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Me.refreshCurrentView()
         End If
+        moneyDialog.Dispose()
     End Sub
 
     Private Sub Change_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Change_Button.Click
@@ -127,12 +132,13 @@ Public Class f_Incoming
             Dim currentObject As New cMoneyObject(CType(Me.DataGridView1.Item("myId", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Long))
             currentObject.MoneyDate = CType(Me.DataGridView1.Item("myDate", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Date)
             currentObject.MoneyAmount = CType(Me.DataGridView1.Item("myAmount", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Double)
-            currentObject.MoneyRemark = CType(Me.DataGridView1.Item("myRemark", Me.DataGridView1.SelectedCells(0).RowIndex).Value, String)
+            currentObject.MoneyRemark = Me.DataGridView1.Item("myRemark", Me.DataGridView1.SelectedCells(0).RowIndex).Value.ToString()
             Dim moneyDialog As New MoneyObject()
             moneyDialog.myCurrentObject = currentObject
             If moneyDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Me.refreshCurrentView()
             End If
+            moneyDialog.Dispose()
         End If
     End Sub
 End Class

@@ -1,8 +1,8 @@
 Public Class f_Outgoing
 
     ''' <summary>
-    ''' Starts True so that the value and row events raised while Fill loads the grid do not enable
-    ''' saving; only a cell click clears it.
+    ''' True while Fill loads the grid, so that the value and row events it raises do not enable
+    ''' saving.
     ''' </summary>
     Private m_isLoading As Boolean = True 'tracks when form reads data.  Don't trigger change event when isLoading is set to True
 
@@ -10,12 +10,15 @@ Public Class f_Outgoing
 
         ' ClearBeforeFill is True, so Fill empties the table before loading the rows.
         Me.MyOutgoingItemsTableAdapter.Fill(Me.SimplyHomeDBDataSet.myOutgoingItems)
+        m_isLoading = False
 
     End Sub
 
     Private Sub refreshCurrentView()
         ' Reloading clears the table first, so any unsaved grid edits are dropped.
+        m_isLoading = True
         Me.MyOutgoingItemsTableAdapter.Fill(Me.SimplyHomeDBDataSet.myOutgoingItems)
+        m_isLoading = False
     End Sub
 
 
@@ -92,7 +95,7 @@ Public Class f_Outgoing
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        ' From the first click on, value changes and removed rows count as user edits.
+        ' Value changes and removed rows count as user edits.
         m_isLoading = False
     End Sub
 
@@ -124,6 +127,7 @@ Public Class f_Outgoing
         If (f.ShowDialog = Windows.Forms.DialogResult.OK) Then
             refreshCurrentView()
         End If
+        f.Dispose()
     End Sub
 
     Private Sub Change_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Change_Button.Click
@@ -140,8 +144,8 @@ Public Class f_Outgoing
         Dim mOut As New cOutObject(DataGridView1.Item("myId", DataGridView1.SelectedCells(0).RowIndex).Value)
         mOut.OutDate = DataGridView1.Item("myDate", DataGridView1.SelectedCells(0).RowIndex).Value
         mOut.OutAmount = DataGridView1.Item("myAmount", DataGridView1.SelectedCells(0).RowIndex).Value
-        mOut.OutOwner = DataGridView1.Item("myOwner", DataGridView1.SelectedCells(0).RowIndex).Value
-        mOut.OutRemark = DataGridView1.Item("myRemark", DataGridView1.SelectedCells(0).RowIndex).Value
+        mOut.OutOwner = DataGridView1.Item("myOwner", DataGridView1.SelectedCells(0).RowIndex).Value.ToString()
+        mOut.OutRemark = DataGridView1.Item("myRemark", DataGridView1.SelectedCells(0).RowIndex).Value.ToString()
 
         Dim mEdit As New OutObject
         mEdit.myCurrentObject = mOut
@@ -150,6 +154,7 @@ Public Class f_Outgoing
         If (mEdit.ShowDialog = Windows.Forms.DialogResult.OK) Then
             refreshCurrentView()
         End If
+        mEdit.Dispose()
 
     End Sub
 

@@ -34,19 +34,39 @@ Public Class ExpenseTests
     End Sub
 
     <Fact>
-    Public Sub AnnuleerDeletesOnlyANewRowWithoutAmountPayeeAndRemark()
+    Public Sub AnnuleerDeletesTheNewRowWhateverWasTyped()
         Reset()
         Dim screen As f_Outgoing = ExpenseScreen()
-        Dim cancel = Function(payee As String) _
-            Sub(dialog As Form)
+        Run(Sub() screen.New_Button.PerformClick(),
+            Sub(dialog)
                 Dim expense As OutObject = CType(dialog, OutObject)
-                expense.ThisOwner.Text = payee
+                expense.ThisNud.Value = 2.5D
+                expense.ThisOwner.Text = "Bakker"
                 expense.Cancel_Button.PerformClick()
-            End Sub
-        Run(Sub() screen.New_Button.PerformClick(), cancel(""))
+            End Sub)
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM myOutgoingItems")))
-        Run(Sub() screen.New_Button.PerformClick(), cancel("Bakker"))
-        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM myOutgoingItems")))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedWijzigShowsAMessageAndKeepsTheDialogOpen()
+        Reset(Payees)
+        Dim screen As f_Outgoing = ExpenseScreen()
+        ClickCell(screen.DataGridView1, "myOwner", 1)
+        Dim result As DialogResult
+        Run(Sub() screen.Change_Button.PerformClick(),
+            Sub(dialog)
+                Dim expense As OutObject = CType(dialog, OutObject)
+                expense.ThisOwner.Text = "Beenhouwer"
+                ' The database can no longer be reached.
+                expense.MyOutgoingItemsTableAdapter.Connection.ConnectionString = "Data Source=localhost,1;Connect Timeout=2"
+                expense.OK_Button.PerformClick()
+                result = expense.DialogResult
+                expense.Cancel_Button.PerformClick()
+            End Sub)
+
+        Assert.Equal({"Fout tijdens update van huidig item"}, Messages)
+        Assert.Equal(DialogResult.None, result)
+        Assert.Equal("Slager", Sql("SELECT myOwner FROM myOutgoingItems WHERE myRemark = 'Worst'"))
     End Sub
 
     <Fact>
@@ -66,6 +86,14 @@ Public Class ExpenseTests
 
         Assert.Equal("Beenhouwer", Sql("SELECT myOwner FROM myOutgoingItems WHERE myId = " & id))
         Assert.Equal(12D, screen.SimplyHomeDBDataSet.myOutgoingItems.FindBymyId(id).myAmount)
+
+        ' A payee that the database holds as NULL opens as an empty one.
+        ClickCell(screen.DataGridView1, "myOwner", 3)
+        Run(Sub() screen.Change_Button.PerformClick(),
+            Sub(dialog)
+                Assert.Equal({"", "Kiosk"}, {CType(dialog, OutObject).ThisOwner.Text, CType(dialog, OutObject).ThisRemark.Text})
+                CType(dialog, OutObject).Cancel_Button.PerformClick()
+            End Sub)
     End Sub
 
     <Fact>

@@ -32,7 +32,7 @@ Public Class IncomeTests
     End Sub
 
     <Fact>
-    Public Sub AnnuleerDeletesOnlyANewRowThatIsStillUntouched()
+    Public Sub AnnuleerDeletesTheNewRowWhateverWasTypedButNoExistingRow()
         Reset("INSERT INTO myIncomingItems (myDate, myAmount, myRemark) VALUES ('2026-01-05 00:00:00.000', 0, '')")
         Dim screen As f_Incoming = IncomeScreen()
         Dim cancel = Function(amount As Decimal, remark As String) _
@@ -46,12 +46,12 @@ Public Class IncomeTests
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM myIncomingItems")))
         Run(Sub() screen.New_Button.PerformClick(), cancel(5D, ""))
         Run(Sub() screen.New_Button.PerformClick(), cancel(0D, "Bewaren"))
-        Assert.Equal(3, CInt(Sql("SELECT COUNT(*) FROM myIncomingItems")))
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM myIncomingItems")))
 
         ' An existing row with amount 0 and no remark stays as well.
         ClickCell(screen.DataGridView1, "myRemark", 0)
         Run(Sub() screen.Change_Button.PerformClick(), cancel(0D, ""))
-        Assert.Equal(3, CInt(Sql("SELECT COUNT(*) FROM myIncomingItems")))
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM myIncomingItems")))
     End Sub
 
     <Fact>
@@ -74,6 +74,16 @@ Public Class IncomeTests
         Assert.Equal("Rente februari", Sql("SELECT myRemark FROM myIncomingItems WHERE myId = " & id))
         Assert.Equal(3.75D, screen.SimplyHomeDBDataSet.myIncomingItems.FindBymyId(id).myAmount)
         Assert.Equal("Loon", Sql("SELECT myRemark FROM myIncomingItems WHERE myId <> " & id))
+
+        ' A remark that the database holds as NULL opens as an empty one.
+        Sql("UPDATE myIncomingItems SET myRemark = NULL WHERE myId = " & id)
+        screen = IncomeScreen()
+        ClickCell(screen.DataGridView1, "myRemark", 1)
+        Run(Sub() screen.Change_Button.PerformClick(),
+            Sub(dialog)
+                Assert.Equal("", CType(dialog, MoneyObject).ThisRemark.Text)
+                CType(dialog, MoneyObject).Cancel_Button.PerformClick()
+            End Sub)
     End Sub
 
     <Fact>

@@ -53,7 +53,8 @@ Module Ui
         Finally
             timer.Stop()
             timer.Dispose()
-            ' The program leaves its dialogs undisposed, and Mono's finalizer chokes on them at exit.
+            ' Message boxes and dialogs that a failed answer closed may be left undisposed, and Mono's
+            ' finalizer chokes on them at exit.
             For Each dialog As Form In handled
                 dialog.Dispose()
             Next
