@@ -15,7 +15,7 @@ Public Class OutObject
 
     Private p_ownersList As New List(Of String)
 
-    Private Sub MoneyObject_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OutObject_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.MyOutgoingDistinctOwnersTableAdapter.Fill(Me.SimplyHomeDBDataSet.myOutgoingDistinctOwners)
         Me.MyOutgoingItemsTableAdapter.Fill(Me.SimplyHomeDBDataSet.myOutgoingItems)

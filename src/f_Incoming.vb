@@ -40,12 +40,12 @@ Public Class f_Incoming
     ''' Setting e.Cancel keeps the typed text in the cell and keeps focus there until the value
     ''' passes.
     ''' </summary>
-    Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
+    Private Sub DataGridView1_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
         If Me.DataGridView1.Columns(e.ColumnIndex).Name = "myDate" Then
             Try
                 ' Dates are parsed with the current culture, which is why the message shows the
                 ' day-first form 31/12/2001.
-                Dim index As Date = CType(e.FormattedValue, Date)
+                Dim typedDate As Date = CType(e.FormattedValue, Date)
             Catch ex As Exception
                 MessageBox.Show("Ongeldig formaat, enkel datums toegestaan, bv 31/12/2001")
                 e.Cancel = True
@@ -54,10 +54,10 @@ Public Class f_Incoming
         End If
         If Me.DataGridView1.Columns(e.ColumnIndex).Name = "myAmount" Then
             Try
-                Dim index As Double = CType(e.FormattedValue, Double)
+                Dim typedAmount As Double = CType(e.FormattedValue, Double)
                 ' Both bounds are exclusive: 999999999.99 passes, while 1000000000 and -1000000000
                 ' are rejected.
-                If index <= -1000000000 OrElse index >= 1000000000 Then
+                If typedAmount <= -1000000000 OrElse typedAmount >= 1000000000 Then
                     MessageBox.Show("Ongeldig formaat, enkel getallen tussen -999.999.999,99 en 999.999.999 zijn toegestaan")
                     e.Cancel = True
                 End If
@@ -69,7 +69,7 @@ Public Class f_Incoming
         End If
         If Me.DataGridView1.Columns(e.ColumnIndex).Name = "myRemark" Then
             Try
-                Dim index As String = CType(e.FormattedValue, String)
+                Dim typedText As String = CType(e.FormattedValue, String)
             Catch ex As Exception
                 MessageBox.Show("Ongeldig formaat, enkel tekst toegestaan")
                 e.Cancel = True

@@ -33,13 +33,13 @@ Public Class f_Outgoing
 
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
+    Private Sub DataGridView1_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
 
         If (DataGridView1.Columns(e.ColumnIndex).Name = "myDate") Then
             Try
                 ' The implicit conversion throws on text that is not a date in the current
                 ' culture; Cancel keeps the focus in the cell until it is corrected.
-                Dim d As Date = e.FormattedValue
+                Dim typedDate As Date = e.FormattedValue
             Catch ex As Exception
                 MessageBox.Show("Ongeldig formaat, enkel datums zijn toegestaan, bv 31/12/2001")
                 e.Cancel = True
@@ -48,10 +48,10 @@ Public Class f_Outgoing
 
         If (DataGridView1.Columns(e.ColumnIndex).Name = "myAmount") Then
             Try
-                Dim d As Double = e.FormattedValue
+                Dim typedAmount As Double = e.FormattedValue
                 ' Both bounds are exclusive: 999999999.99 passes, while 1000000000 and -1000000000
                 ' are rejected.
-                If (d <= -1000000000 OrElse d >= 1000000000) Then
+                If (typedAmount <= -1000000000 OrElse typedAmount >= 1000000000) Then
                     MessageBox.Show("Ongeldig formaat, enkel getallen tussen -999.999.999,99 en 999.999.999 zijn toegestaan")
                     e.Cancel = True
                 End If
@@ -63,7 +63,7 @@ Public Class f_Outgoing
 
         If (DataGridView1.Columns(e.ColumnIndex).Name = "myOwner") Then
             Try
-                Dim d As String = e.FormattedValue
+                Dim typedText As String = e.FormattedValue
             Catch ex As Exception
                 MessageBox.Show("Ongeldig formaat, enkel tekst is toegestaan")
                 e.Cancel = True
@@ -72,7 +72,7 @@ Public Class f_Outgoing
 
         If (DataGridView1.Columns(e.ColumnIndex).Name = "myRemark") Then
             Try
-                Dim d As String = e.FormattedValue
+                Dim typedText As String = e.FormattedValue
             Catch ex As Exception
                 MessageBox.Show("Ongeldig formaat, enkel tekst is toegestaan")
                 e.Cancel = True
