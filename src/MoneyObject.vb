@@ -74,7 +74,7 @@ Public Class MoneyObject
             Me.MyIncomingItemsTableAdapter.UpdateByIdQuery( _
                 Me.ThisDtp.Value.Date _
               , Me.ThisNud.Value _
-              , Me.ThisRemark.Text.ToString _
+              , Me.ThisRemark.Text _
               , Me.m_myCurrentObject.MoneyId _
               )
 
@@ -145,7 +145,7 @@ Public Class MoneyObject
         ' NumericUpDown throws when the amount lies outside its Minimum/Maximum; the Try in Load
         ' catches it and closes the form.
         Me.ThisNud.Value = CDec(m_myCurrentObject.MoneyAmount)
-        Me.ThisRemark.Text = CType(m_myCurrentObject.MoneyRemark, String)
+        Me.ThisRemark.Text = m_myCurrentObject.MoneyRemark
 
     End Sub
 

@@ -67,16 +67,16 @@ Public Class OutObject
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         'first before anything, cut owner to fit in database field
-        Dim formattedOwner As String = ThisOwner.Text.ToString()
+        Dim formattedOwner As String = ThisOwner.Text
         ' A 60 character payee is stored as its first 50 characters.
-        If ThisOwner.Text.ToString().Length > 50 Then
-            formattedOwner = ThisOwner.Text.Substring(0, 50).ToString()
+        If ThisOwner.Text.Length > 50 Then
+            formattedOwner = ThisOwner.Text.Substring(0, 50)
         End If
         'try to update entry in database and if fail, notify and exit
 
         Try
             ' Only the date part is written, so the time from Now in the insert is dropped here.
-            MyOutgoingItemsTableAdapter.UpdateByIdQuery(ThisDtp.Value.Date, ThisNud.Value, formattedOwner, ThisRemark.Text.ToString(), m_myCurrentObject.OutId)
+            MyOutgoingItemsTableAdapter.UpdateByIdQuery(ThisDtp.Value.Date, ThisNud.Value, formattedOwner, ThisRemark.Text, m_myCurrentObject.OutId)
         Catch ex As Exception
             MessageBox.Show("Fout tijdens update van huidig item")
             Exit Sub
@@ -145,7 +145,7 @@ Public Class OutObject
             MessageBox.Show("Fout tijdens toevoegen van nieuwe rij in database")
             Me.Close()
         End Try
-        Return CLng(rowId)
+        Return rowId
 
     End Function
 

@@ -125,10 +125,8 @@ Public Class f_Incoming
 
     Private Sub Change_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Change_Button.Click
         If DataGridView1.SelectedCells.Count > 0 Then
-            Dim currentrow As DataGridViewRow
             ' Only the row of the first selected cell is edited, even when several rows are
             ' selected.
-            currentrow = Me.DataGridView1.Rows(Me.DataGridView1.SelectedCells(0).RowIndex)
             Dim currentObject As New cMoneyObject(CType(Me.DataGridView1.Item("myId", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Long))
             currentObject.MoneyDate = CType(Me.DataGridView1.Item("myDate", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Date)
             currentObject.MoneyAmount = CType(Me.DataGridView1.Item("myAmount", Me.DataGridView1.SelectedCells(0).RowIndex).Value, Double)

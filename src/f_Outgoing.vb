@@ -137,8 +137,6 @@ Public Class f_Outgoing
             Exit Sub
         End If
 
-        Dim row As DataGridViewRow = DataGridView1.Rows(DataGridView1.SelectedCells(0).RowIndex)
-
         ' Create the new cOutObject and pass to new form OutObject
 
         Dim mOut As New cOutObject(DataGridView1.Item("myId", DataGridView1.SelectedCells(0).RowIndex).Value)
