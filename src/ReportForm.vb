@@ -2,11 +2,11 @@ Imports Microsoft.Reporting.WinForms
 
 Partial Public Class ReportForm
 
-    Dim startD As ReportParameter
-    Dim endD As ReportParameter
+    Dim startParameter As ReportParameter
+    Dim endParameter As ReportParameter
 
-    Dim startDd As Date
-    Dim endDd As Date
+    Dim startDate As Date
+    Dim endDate As Date
 
 
     Private Sub ReportForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -147,11 +147,11 @@ Partial Public Class ReportForm
     Private Sub setStartEnd()
         Dim year As Integer = CInt(Year_combo.SelectedItem)
         If rb_yearly.Checked Then
-            startDd = New Date(year, 1, 1)
-            endDd = New Date(year, 12, 31)
+            startDate = New Date(year, 1, 1)
+            endDate = New Date(year, 12, 31)
         Else
-            startDd = New Date(year, monthToInt(CStr(Month_combo.SelectedItem)), 1)
-            endDd = startDd.AddMonths(1).AddDays(-1)
+            startDate = New Date(year, monthToInt(CStr(Month_combo.SelectedItem)), 1)
+            endDate = startDate.AddMonths(1).AddDays(-1)
         End If
     End Sub
 
@@ -159,21 +159,21 @@ Partial Public Class ReportForm
 
         ' These names must match the parameters declared in both report files, or SetParameters
         ' fails at run time.
-        startD = New ReportParameter("StartDate_Parameter", startDd)
-        endD = New ReportParameter("EndDate_Parameter", endDd)
+        startParameter = New ReportParameter("StartDate_Parameter", startDate)
+        endParameter = New ReportParameter("EndDate_Parameter", endDate)
 
         ' In VB, (1) is the upper bound, so this array holds two elements: index 0 for the start
         ' date and index 1 for the end date.
-        Dim [paramArray](1) As ReportParameter
-        [paramArray](0) = startD
-        [paramArray](1) = endD
-        Me.ReportViewer1.LocalReport.SetParameters([paramArray])
+        Dim parameters(1) As ReportParameter
+        parameters(0) = startParameter
+        parameters(1) = endParameter
+        Me.ReportViewer1.LocalReport.SetParameters(parameters)
         Me.ReportViewer1.RefreshReport()
 
     End Sub
 
     Private Sub Go_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Go_Button.Click
-        ' This must run first, because setParameters reads startDd and endDd.
+        ' This must run first, because setParameters reads startDate and endDate.
         setStartEnd()
 
         If Incoming_rb.Checked = True Then
